@@ -52,12 +52,12 @@ Friend Class Database
                     Query(command, reply, more)
                 Else
                     Dim count As Integer = command.ExecuteNonQuery()
-                    Dim done As Integer = Array.IndexOf({"", "", "INSERT", "DELETE", "UPDATE"}, verb)
-                    If done < 2 Then
-                        reply.Done(more, 0, 0)
-                    Else
-                        reply.Done(&H10 Or more, &HC1 + done, count)
-                    End If
+                    Select Case verb   ' the count is valid, and SqlClient adds it up, for these alone
+                        Case "INSERT" : reply.Done(&H10 Or more, &HC3, count)
+                        Case "DELETE" : reply.Done(&H10 Or more, &HC4, count)
+                        Case "UPDATE" : reply.Done(&H10 Or more, &HC5, count)
+                        Case Else : reply.Done(more, 0, 0)
+                    End Select
                 End If
             End Using
         Next

@@ -111,7 +111,7 @@ Public Class LoginTests
         Dim table As CaldarexDataSet.Fenririo_loginDataTable = logins.GetData()
         logins.UPDATEStatut(True, "Alice", 1, 1)
         table.Rows(0)("Mdp") = "change"
-        Assert.Throws(Of DBConcurrencyException)(Function() logins.Update(table.Rows(0)))
+        Assert.Throws(Of DBConcurrencyException)(Function() logins.Update(table))
         Assert.Equal("mdp1", CStr(logins.GetData().Rows(0)("Mdp")))
     End Sub
 

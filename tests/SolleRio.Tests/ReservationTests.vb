@@ -25,6 +25,7 @@ Public Class ReservationTests
         Assert.Equal(New Object() {Tuesday.AddHours(9), Nothing, Nothing}, Column(table, "DateReservation "))
         Assert.Equal(New Object() {New TimeSpan(4, 0, 0), Nothing, Nothing}, Column(table, "TempsUtilisation"))
         Assert.Throws(Of System.Data.SqlClient.SqlException)(Function() reservations1.Insert(Tuesday.AddHours(8), Nothing, Tuesday, "Bob", "compte1", False, Nothing, Nothing, False))
+        Assert.Equal(3, reservations1.GetData().Rows.Count)
     End Sub
 
     <Fact>
