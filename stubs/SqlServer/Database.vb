@@ -85,7 +85,7 @@ Friend Class Database
                 Dim column As Integer = i
                 Select Case declared(i)
                     Case "INT", "INTEGER" : types.Add("INT")
-                    Case "BIT", "DATE", "TIME", "DATETIME", "DATETIME2", "REAL" : types.Add(declared(i))
+                    Case "BIT", "DATE", "TIME", "DATETIME", "DATETIME2" : types.Add(declared(i))
                     Case Else : types.Add(If(rows.Any(Function(r) TypeOf r(column) Is String AndAlso CStr(r(column)).Length > 4000), "MAX", "NVARCHAR"))
                 End Select
             Next

@@ -1,6 +1,6 @@
 ' SQL Server's stand-in, written for SolleRio's tests and example: it is not SQL Server.
 ' The TDS 7.4 encodings it needs: the tokens of a reply, and the typed values that come and go
-' (int, bit, nvarchar, date, time, datetime, datetime2, datetimeoffset, float).
+' (int, bit, nvarchar, date, time, datetime, datetime2, datetimeoffset).
 
 '''<summary>Builds the token stream of one reply.</summary>
 Friend Class TdsReply
@@ -47,7 +47,7 @@ Friend Class TdsReply
         writer.Write(0)
     End Sub
 
-    '''<summary>COLMETADATA for columns of the given SQL types (DATE, TIME, DATETIME, DATETIME2, BIT, INT, REAL, NVARCHAR or MAX).</summary>
+    '''<summary>COLMETADATA for columns of the given SQL types (DATE, TIME, DATETIME, DATETIME2, BIT, INT, NVARCHAR or MAX).</summary>
     Public Sub Columns(names As IList(Of String), types As IList(Of String))
         writer.Write(CByte(&H81))
         writer.Write(CUShort(names.Count))
@@ -57,7 +57,6 @@ Friend Class TdsReply
             Select Case types(i)
                 Case "INT" : writer.Write(New Byte() {&H26, 4})
                 Case "BIT" : writer.Write(New Byte() {&H68, 1})
-                Case "REAL" : writer.Write(New Byte() {&H6D, 8})
                 Case "DATE" : writer.Write(CByte(&H28))
                 Case "TIME" : writer.Write(New Byte() {&H29, 7})
                 Case "DATETIME" : writer.Write(New Byte() {&H6F, 8})
@@ -85,7 +84,6 @@ Friend Class TdsReply
             Select Case types(i)
                 Case "INT" : writer.Write(CByte(4)) : writer.Write(CInt(value))
                 Case "BIT" : writer.Write(CByte(1)) : writer.Write(CByte(If(CBool(value), 1, 0)))
-                Case "REAL" : writer.Write(CByte(8)) : writer.Write(CDbl(value))
                 Case "DATE" : writer.Write(CByte(3)) : WriteDays(CDate(value))
                 Case "TIME" : writer.Write(CByte(5)) : WriteTime(CType(value, TimeSpan))
                 Case "DATETIME2" : writer.Write(CByte(8)) : WriteTime(CDate(value).TimeOfDay) : WriteDays(CDate(value))
@@ -126,16 +124,14 @@ Friend Class TdsReply
     Public Shared Function ReadValue(reader As BinaryReader) As Object
         Dim type As Byte = reader.ReadByte()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F   ' INTN, BITN, FLTN, DATETIMN
+            Case &H26, &H68, &H6F   ' INTN, BITN, DATETIMN
                 reader.ReadByte()
                 Dim length As Integer = reader.ReadByte()
                 If length = 0 Then Return Nothing
                 Dim bytes As Byte() = reader.ReadBytes(length)
                 Select Case type
                     Case &H68 : Return bytes(0) <> 0
-                    Case &H6D : Return If(length = 8, BitConverter.ToDouble(bytes, 0), BitConverter.ToSingle(bytes, 0))
                     Case &H6F
-                        If length = 4 Then Return New Date(1900, 1, 1).AddDays(BitConverter.ToUInt16(bytes, 0)).AddMinutes(BitConverter.ToUInt16(bytes, 2))
                         Dim milliseconds As Double = Math.Floor(BitConverter.ToUInt32(bytes, 4) / 0.3 + 0.5)
                         Return New Date(1900, 1, 1).AddDays(BitConverter.ToInt32(bytes, 0)).AddMilliseconds(milliseconds)
                     Case Else
@@ -156,7 +152,7 @@ Friend Class TdsReply
                 Dim moment As Date = Date.MinValue.AddDays(ReadInteger(bytes, timeLength, 3)).Add(time)
                 If type = &H2B Then moment = moment.AddMinutes(BitConverter.ToInt16(bytes, timeLength + 3))
                 Return moment
-            Case &HE7, &HEF   ' NVARCHAR, NCHAR
+            Case &HE7   ' NVARCHAR
                 Dim maxLength As Integer = reader.ReadUInt16()
                 reader.ReadBytes(5)
                 If maxLength <> &HFFFF Then
@@ -172,12 +168,6 @@ Friend Class TdsReply
                     text.Write(reader.ReadBytes(chunk))
                 Loop
                 Return Encoding.Unicode.GetString(text.ToArray())
-            Case &H63   ' NTEXT
-                reader.ReadInt32()
-                reader.ReadBytes(5)
-                Dim length As Integer = reader.ReadInt32()
-                If length = -1 Then Return Nothing
-                Return Encoding.Unicode.GetString(reader.ReadBytes(length))
             Case Else
                 Throw New NotSupportedException($"TDS type 0x{type:X2} is not supported by SQL Server's stand-in")
         End Select
