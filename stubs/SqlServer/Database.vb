@@ -10,6 +10,7 @@ Friend Class Database
 
     Public Sub New(schemaScript As String)
         connection.Open()
+        connection.CreateCollation("CI", Function(a As String, b As String) String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), CultureInfo.InvariantCulture, CompareOptions.IgnoreCase))
         Run(schemaScript, New Dictionary(Of String, Object)(), New TdsReply())
     End Sub
 
@@ -156,12 +157,14 @@ Friend Class Database
     End Function
 
     '''<summary>The statements of a batch, with the T-SQL spellings that SQLite lacks rewritten: the dbo schema,
-    '''SCOPE_IDENTITY(), INT IDENTITY(1,1) … PRIMARY KEY (never reusing an Id), NVARCHAR(n or MAX); nvarchar compares without case, as in SQL Server's default collation.</summary>
+    '''SCOPE_IDENTITY(), INT IDENTITY(1,1) … PRIMARY KEY (never reusing an Id), NVARCHAR(n or MAX); nvarchar refuses more than n
+    '''characters and compares without case or trailing spaces, as in SQL Server's default collation.</summary>
     Private Shared Function Split(sql As String) As List(Of String)
         sql = Regex.Replace(sql, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "\bSCOPE_IDENTITY\(\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "\bINT\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)([^,]*?PRIMARY\s+KEY)", "INTEGER$1 AUTOINCREMENT", RegexOptions.IgnoreCase)
-        sql = Regex.Replace(sql, "\bNVARCHAR\s*\(\s*(\d+|MAX)\s*\)", "NVARCHAR COLLATE NOCASE", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "(\[[^\]]+\]|\w+)\s+NVARCHAR\s*\(\s*(\d+)\s*\)", "$1 NVARCHAR COLLATE CI CHECK (length($1) <= $2)", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "\bNVARCHAR\s*\(\s*MAX\s*\)", "NVARCHAR COLLATE CI", RegexOptions.IgnoreCase)
         Return Regex.Matches(sql, "(?:--[^\n]*|'[^']*'|\[[^\]]*\]|[^;'\[-]|-)+").Select(Function(m) m.Value.Trim()).
             Where(Function(s) Regex.Replace(s, "--[^\n]*", "").Trim().Length > 0).ToList()
     End Function

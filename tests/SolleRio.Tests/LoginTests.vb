@@ -58,6 +58,7 @@ Public Class LoginTests
         Assert.Equal(New Object() {1, True, "compte9", 5000, False, True, "Projet"},
                      {row("Id"), row("Type"), row("User"), CStr(row("Mdp")).Length, row("StatutUtilisation"), row("Active"), row("Reserve")})
         Assert.True(row.IsNull("Collabutilsiation"))
+        Assert.Throws(Of System.Data.SqlClient.SqlException)(Function() logins.Insert(True, New String("u"c, 51), "mdp", False, True, Nothing, Nothing))
     End Sub
 
     <Fact>

@@ -91,6 +91,8 @@ Public Class UserTests
         Assert.Null(users.Adminrequete("Personne"))
         Assert.Null(users.Interrogation("Personne"))
         Assert.Null(users.CollabPrio("Personne"))
+        users.InsertBase(True, "Émile ")
+        Assert.Equal(True, users.Interrogation("émile"))
     End Sub
 
     <Fact>
