@@ -89,10 +89,10 @@ Friend Class TdsReply
                 Case "DATETIME2" : writer.Write(CByte(8)) : WriteTime(CDate(value).TimeOfDay) : WriteDays(CDate(value))
                 Case "DATETIME"
                     Dim d As Date = CDate(value)
-                    Dim ticks As Long = CLng(Math.Floor(d.TimeOfDay.Ticks / TimeSpan.TicksPerMillisecond * 0.3 + 0.5))
+                    Dim threeHundredths As Long = CLng(Math.Floor(d.TimeOfDay.Ticks / TimeSpan.TicksPerMillisecond * 0.3 + 0.5))
                     writer.Write(CByte(8))
-                    writer.Write(CInt((d.Date - New Date(1900, 1, 1)).Days))
-                    writer.Write(CUInt(ticks))
+                    writer.Write((d.Date - New Date(1900, 1, 1)).Days)
+                    writer.Write(CUInt(threeHundredths))
                 Case "MAX"
                     Dim bytes As Byte() = Encoding.Unicode.GetBytes(CStr(value))
                     writer.Write(CULng(bytes.Length))
